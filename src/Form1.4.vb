@@ -1,0 +1,66 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub SCorecost_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SCorecost.MouseDown
+        ' Selecting on mouse down lets a typed value replace the old one.
+        SCorecost.SelectAll()
+    End Sub
+    Private Sub SCcrystalcost_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SCcrystalcost.MouseDown
+        SCcrystalcost.SelectAll()
+    End Sub
+    Private Sub SCcraftcost_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SCcraftcost.MouseDown
+        SCcraftcost.SelectAll()
+    End Sub
+    Private Sub SCmultiplyer_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SCmultiplyer.MouseDown
+        SCmultiplyer.SelectAll()
+    End Sub
+    Private Sub SCgrade_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SCgrade.MouseDown
+        ' Opens the list on a click anywhere in the box, not only on the arrow.
+        SCgrade.DroppedDown = True
+    End Sub
+    Private Sub SCtype_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SCtype.MouseDown
+        SCtype.DroppedDown = True
+    End Sub
+    Private Sub SCsell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SCsell.Click
+        ' The cost-per-shot text is converted to a number here, and nothing is updated unless it
+        ' is above zero.
+        If SCcostpershot.Text > 0 Then
+            Dim result As Double
+            Dim roundedpercent As String
+            Dim localHL2 As String
+            ' Text is converted to Integer, so a fractional entry is rounded before the
+            ' subtraction.
+            Dim input1 As Integer = SCsalesprice.Text
+            Dim input2 As Integer = SCcostpershot.Text
+            Dim input3 As Integer = SCtotalcreated.Text
+            result = (input1 - input2)
+            SCprofitpershot.Text = result
+
+            ' Profit per shot times pieces made, kept as text for the status message; 5 per shot
+            ' over 100 pieces gives "500".
+            localHL2 = result * input3
+            SCtotalprofit.Text = localHL2
+
+            ' Total cost stays as text and is converted only when it divides the profit; 500 over
+            ' 2000 shows as 25 after rounding to two places.
+            Dim localTP As String = SCtotalcost.Text()
+
+            'Percent Profit
+            roundedpercent = (Decimal.Round(((localHL2 / localTP) * 100), 2, MidpointRounding.AwayFromZero))
+
+            ' A total profit of exactly zero takes the profit branch, giving black text and a 0%
+            ' message.
+            If SCtotalprofit.Text < 0 Then
+                SCprofitpershot.ForeColor = Color.Red
+                SCtotalprofit.ForeColor = Color.Red
+                Status.ForeColor = Color.Red
+                Status.Text = "Making a loss upon sale"
+            Else
+                SCprofitpershot.ForeColor = Color.Black
+                SCtotalprofit.ForeColor = Color.Black
+                Status.ForeColor = Color.Black
+                Status.Text = "Making " + roundedpercent + "% Profit       (Cost: " + localTP + "  Profit: " + localHL2 + ")"
+            End If
+        End If
+    End Sub
+End Class
