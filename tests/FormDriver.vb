@@ -1,0 +1,36 @@
+Imports System.Windows.Forms
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shows the real main window and works it as a user does: the tab first, then typing,
+''' choosing and clicking.
+''' </summary>
+Public Class FormDriver
+    Inherits Control
+    Implements IDisposable
+
+    Public ReadOnly Form As New Form1
+
+    Public Sub New()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub OpenTab(ByVal page As TabPage)
+        Form.TabControl1.SelectedTab = page
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A click on a control that has no PerformClick, such as a text box.</summary>
+    Public Sub ClickOn(ByVal target As Control)
+        InvokeOnClick(target, EventArgs.Empty)
+        Application.DoEvents()
+    End Sub
+
+    Public Shadows Sub Dispose() Implements IDisposable.Dispose
+        If Not Form.IsDisposed Then Form.Close()
+        Application.DoEvents()
+        MyBase.Dispose()
+    End Sub
+End Class
