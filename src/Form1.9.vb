@@ -171,7 +171,7 @@ Partial Public Class Form1
         End If
 
         ' 573 and 2865 are shared by Chakram, Crystal Staff, Crystalized Ice Bow, Cursed Dagger,
-        ' Flamberge, Orcish Glave, Silver Axe and Stormbringer. Changing that group's counts means
+        ' Flamberge, Orcish Glaive, Silver Axe and Stormbringer. Changing that group's counts means
         ' editing each of those blocks.
         If LSweaponANDarmour.Text = "Chakram" Then
             ADenaPcs = 573 : CrysPcs = 2865
@@ -333,7 +333,7 @@ Partial Public Class Form1
             Status.Text = "Purchased " & LSQ1.Text & " " & LSweaponANDarmour.Text & " for " & FinalPrise & "a each"
         End If
 
-        If LSweaponANDarmour.Text = "Domon's Tunic" Then
+        If LSweaponANDarmour.Text = "Demon's Tunic" Then
             ADenaPcs = 184 : CrysPcs = 920
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
@@ -544,7 +544,7 @@ Partial Public Class Form1
             Status.Text = "Purchased " & LSQ1.Text & " " & LSweaponANDarmour.Text & " for " & FinalPrise & "a each"
         End If
 
-        If LSweaponANDarmour.Text = "Orcish Glave" Then
+        If LSweaponANDarmour.Text = "Orcish Glaive" Then
             ADenaPcs = 573 : CrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
@@ -736,7 +736,7 @@ Partial Public Class Form1
             Status.Text = "Purchased " & LSQ1.Text & " " & LSweaponANDarmour.Text & " for " & FinalPrise & "a each"
         End If
 
-        If LSweaponANDarmour.Text = "Theca Leather Gaters" Then
+        If LSweaponANDarmour.Text = "Theca Leather Gaiters" Then
             ADenaPcs = 129 : CrysPcs = 645
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
