@@ -861,7 +861,7 @@ Partial Public Class Form1
                     crystalneeded = SCmultiplyer.Text / 100
                     oreneeded = ore * crystalneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = crystalneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
                     totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
                     SCtotalcost.Text = totalcost
@@ -933,7 +933,7 @@ Partial Public Class Form1
                     crystalneeded = SCmultiplyer.Text / 200
                     oreneeded = ore * crystalneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = crystalneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
                     totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
                     SCtotalcost.Text = totalcost
@@ -1005,7 +1005,7 @@ Partial Public Class Form1
                     crystalneeded = SCmultiplyer.Text / 100
                     oreneeded = ore * crystalneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = crystalneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
                     totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
                     SCtotalcost.Text = totalcost
@@ -1077,7 +1077,7 @@ Partial Public Class Form1
                     crystalneeded = SCmultiplyer.Text / 200
                     oreneeded = ore * crystalneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = crystalneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
                     totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
                     SCtotalcost.Text = totalcost
@@ -1149,7 +1149,7 @@ Partial Public Class Form1
                     crystalneeded = SCmultiplyer.Text / 200
                     oreneeded = ore * crystalneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = crystalneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
                     totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
                     SCtotalcost.Text = totalcost
