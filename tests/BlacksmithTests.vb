@@ -14,4 +14,18 @@ Public Class BlacksmithTests
             Assert.Equal("21 Ancient Adena exchanged", d.Form.Status.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ChoosingAnItemUnsealsIt()
+        Using d As New FormDriver
+            d.OpenTab(d.Form.TabPage3)
+            d.Form.BMaacost.Text = "2"
+            d.Form.BMquantity.Text = "1"
+            d.Form.BMitem.SelectedItem = "Imperial Crusader Shield"
+            Assert.Equal("282000", d.Form.BMtotalaaneeded.Text)
+            Assert.Equal("564000", d.Form.BMtotalcost.Text)
+            Assert.Equal("Unsealed 1 Imperial Crusader Shield", d.Form.Status.Text)
+            Assert.True(d.Form.ICshield.Visible)
+        End Using
+    End Sub
 End Class

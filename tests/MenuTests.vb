@@ -18,4 +18,20 @@ Public Class MenuTests
             Assert.True(d.Form.Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FileExitClosesTheMainWindow()
+        Using d As New FormDriver
+            d.Form.ExitToolStripMenuItem.PerformClick()
+            Assert.True(d.Form.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CloseButtonClosesTheMainWindow()
+        Using d As New FormDriver
+            d.Form.Button8.PerformClick()
+            Assert.True(d.Form.IsDisposed)
+        End Using
+    End Sub
 End Class
