@@ -8,7 +8,6 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class FormDriver
     Inherits Control
-    Implements IDisposable
 
     Public ReadOnly Form As New Form1
 
@@ -28,9 +27,9 @@ Public Class FormDriver
         Application.DoEvents()
     End Sub
 
-    Public Shadows Sub Dispose() Implements IDisposable.Dispose
-        If Not Form.IsDisposed Then Form.Close()
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso Not Form.IsDisposed Then Form.Close()
         Application.DoEvents()
-        MyBase.Dispose()
+        MyBase.Dispose(disposing)
     End Sub
 End Class
