@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports Xunit
-
 Public Class CraftHelperTests
 
     <Fact>

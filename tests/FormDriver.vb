@@ -1,6 +1,4 @@
-Imports System.Windows.Forms
-
-<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Shows the real main window and works it as a user does: the tab first, then typing,

@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class LuxShopTests
 
     Private Shared Sub Calculate(ByVal d As FormDriver, ByVal item As String, ByVal quantity As String)

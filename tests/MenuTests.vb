@@ -1,7 +1,3 @@
-Imports System.Linq
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class MenuTests
 
     <Fact>

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports Xunit
-
 Public Class MerchantTests
 
     Private Shared Sub Calculate(ByVal d As FormDriver, ByVal item As String, ByVal quantity As String)

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports Xunit
-
 Public Class ShotsTests
 
     ''' <summary>Ore 50, crystal 100 and craft 200 each time; grade and type stay unset when Nothing.</summary>
