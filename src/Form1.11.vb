@@ -8,9 +8,8 @@ Partial Public Class Form1
     ''' per item.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        ' LSQ2 must hold a number. CDbl throws InvalidCastException on empty or non-numeric text,
-        ' and it runs before the quantity check below.
-        Dim LSQ2b As Double = CDbl(LSQ2.Text)
+        ' Empty or non-numeric text counts as 0, so the quantity check below reports it.
+        Dim LSQ2b As Double = If(IsNumeric(LSQ2.Text), CDbl(LSQ2.Text), 0)
         Dim c1quantity As Integer
         Dim c2quantity As Integer
         Dim c3cost As Integer
@@ -71,15 +70,16 @@ Partial Public Class Form1
         Dim c54 As Integer
         Dim c55 As Integer
         Dim c56 As Integer
-        ' The text is converted to a number for this comparison. Stopping here below 1 also keeps
-        ' a zero quantity away from the per-item division further down.
-        If LSQ2.Text < 1 Then
+        ' Stopping here below 1 also keeps a zero quantity away from the per-item division
+        ' further down.
+        If LSQ2b < 1 Then
             Status.Text = "Input Quantity"
             Exit Sub
         Else
             ' Each type has its own If rather than ElseIf, but the combo text can equal only one
             ' label. When no label matches, the status stays "Ready" and the result boxes keep
-            ' their previous values.
+            ' their previous values. Both crystal prices must be numbers before any branch runs.
+            If Not IsNumeric(LS3rdCrystalCost.Text) OrElse Not IsNumeric(LS4thCrystalCost.Text) Then Status.Text = "Input Crystal Cost" : Exit Sub
             Status.Text = "Ready"
             ' The labels must match the combo items exactly, including case and spacing. At level
             ' 10 each item needs 50 crystals priced at the 3rd cost and 150 priced at the 4th.

@@ -33,8 +33,11 @@ Partial Public Class Form1
         ElseIf SCtype.Text = "" Then
             Status.Text = "Select Shot Type"
             Status.ForeColor = Color.Red
-        ElseIf SCmultiplyer.Text < 1 Then
+        ElseIf Not IsNumeric(SCmultiplyer.Text) OrElse SCmultiplyer.Text < 1 Then
             Status.Text = "Fill in " & Label1.Text
+            Status.ForeColor = Color.Red
+        ElseIf Not IsNumeric(SCorecost.Text) OrElse Not IsNumeric(SCcrystalcost.Text) OrElse Not IsNumeric(SCcraftcost.Text) Then
+            Status.Text = "Fill in Costs"
             Status.ForeColor = Color.Red
         Else
             ' Each grade and type pair has its own branch running the same three-mode calculation.

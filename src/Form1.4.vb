@@ -22,16 +22,15 @@ Partial Public Class Form1
         SCtype.DroppedDown = True
     End Sub
     Private Sub SCsell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SCsell.Click
-        ' The cost-per-shot text is converted to a number here, and nothing is updated unless it
-        ' is above zero.
-        If SCcostpershot.Text > 0 Then
+        ' Nothing is updated unless every box read here holds a number, the cost per shot is above
+        ' zero and the total cost, which the percentage divides by, is not zero.
+        If IsNumeric(SCcostpershot.Text) AndAlso SCcostpershot.Text > 0 AndAlso IsNumeric(SCsalesprice.Text) AndAlso IsNumeric(SCtotalcreated.Text) AndAlso IsNumeric(SCtotalcost.Text) AndAlso SCtotalcost.Text <> 0 Then
             Dim result As Double
             Dim roundedpercent As String
             Dim localHL2 As String
-            ' Text is converted to Integer, so a fractional entry is rounded before the
-            ' subtraction.
-            Dim input1 As Integer = SCsalesprice.Text
-            Dim input2 As Integer = SCcostpershot.Text
+            ' Price and cost keep their fractions, so a cost of 0.4 per shot is not rounded away.
+            Dim input1 As Double = SCsalesprice.Text
+            Dim input2 As Double = SCcostpershot.Text
             Dim input3 As Integer = SCtotalcreated.Text
             result = (input1 - input2)
             SCprofitpershot.Text = result

@@ -34,10 +34,13 @@ Partial Public Class Form1
             Status.Text = "Select Item"
             Status.ForeColor = Color.Red
         Else
-            ' The Text is converted to a number for this test, so 0 and negative quantities stop
-            ' here with a red prompt.
-            If MMquantity.Text < 1 Then
+            ' Empty, non-numeric, 0 and negative quantities stop here with a red prompt, and so do
+            ' prices that are not numbers.
+            If Not IsNumeric(MMquantity.Text) OrElse MMquantity.Text < 1 Then
                 Status.Text = "Fill in Quantity"
+                Status.ForeColor = Color.Red
+            ElseIf Not IsNumeric(MMscrollcost.Text) OrElse Not IsNumeric(MMaacost.Text) Then
+                Status.Text = "Fill in Costs"
                 Status.ForeColor = Color.Red
             Else
                 'set up all variables

@@ -3,15 +3,16 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Works out profit per item, total profit and profit percentage for one sale. The result turns
-    ''' red when the total profit is negative. If a box doesn't hold a number, the implicit
-    ''' conversion throws and nothing after it is updated.
+    ''' red when the total profit is negative. Nothing is updated unless every box read here holds a
+    ''' number and the total cost, which the percentage divides by, is not zero.
     ''' </summary>
     Private Sub MMsell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MMsell.Click
         Dim scoststring, spricestring, sprofitstring As String
         Dim sprofitdouble As Double
-        ' Despite their names these are Integers. Price, cost and quantity are rounded to whole
-        ' numbers as they are read, using banker's rounding: 2.5 becomes 2 and 3.5 becomes 4.
-        Dim spricedouble, scostdouble, squantityinteger, squantitydouble As Integer
+        ' Price and cost keep their fractions. Despite its name the quantity is an Integer,
+        ' rounded as it is read using banker's rounding: 2.5 becomes 2 and 3.5 becomes 4.
+        Dim spricedouble, scostdouble As Double, squantityinteger, squantitydouble As Integer
+        If Not IsNumeric(MMsalesprice.Text) OrElse Not IsNumeric(MMcosteach.Text) OrElse Not IsNumeric(MMquantity.Text) OrElse Not IsNumeric(MMtotalcost.Text) OrElse MMtotalcost.Text = 0 Then Exit Sub
         ' Text is converted with the current culture, so the decimal and group separators follow
         ' the Windows regional settings.
         spricedouble = MMsalesprice.Text
@@ -29,9 +30,7 @@ Partial Public Class Form1
         ' percentage is relative to whatever that box holds.
         scoststring = MMtotalcost.Text
         ' Gives total profit over total cost as a percentage, rounded to two places. A total
-        ' profit of 100 on a total cost of 500 gives 20, and 1 on 3 gives 33.33. A total cost of
-        ' zero makes the quotient infinite or NaN, which CDec can't convert, so this line throws
-        ' before the loss check runs. An empty total cost box throws in the conversion from text.
+        ' profit of 100 on a total cost of 500 gives 20, and 1 on 3 gives 33.33.
         spricestring = Decimal.Round(CDec((sprofitstring / scoststring) * 100), 2, MidpointRounding.AwayFromZero)
         ' The text is converted back to a number for this comparison. A total profit of exactly
         ' zero takes the profit branch and shows 0%.
@@ -72,9 +71,10 @@ Partial Public Class Form1
         Dim calci4integer, calci5integer, calcj4integer, calcj5integer, calck4integer, calck5integer, calcl4integer, calcl5integer As Integer
         Dim calcttintegtest1 As Integer
 
-        ' Every cell is converted to Integer, including the computed 4 and 5 cells. An empty or
-        ' non-numeric cell anywhere throws here and leaves the grid unchanged. Fractions are
-        ' rounded to whole numbers.
+        ' Every cell is converted to Integer, including the computed 4 and 5 cells, so an empty or
+        ' non-numeric cell anywhere stops here with a prompt and leaves the grid unchanged.
+        ' Fractions are rounded to whole numbers.
+        If GroupBox10.Controls.OfType(Of System.Windows.Forms.TextBox)().Any(Function(cell) cell IsNot CHtotal AndAlso Not IsNumeric(cell.Text)) Then Status.Text = "Fill in every cell" : Exit Sub
         a1integer = A1.Text
         a2integer = A2.Text
         a3integer = A3.Text
@@ -232,7 +232,7 @@ Partial Public Class Form1
         A1.SelectAll()
         ' PerformClick raises Button11's Click only while that button can be selected. If Button11
         ' is disabled or hidden, these clicks only select text. A non-numeric value in any cell
-        ' makes every such click throw.
+        ' makes every such click show a prompt instead.
         Button11.PerformClick()
     End Sub
 
@@ -698,7 +698,7 @@ Partial Public Class Form1
             GMlist.Items.Add("(5)   Enria")
         End If
 
-        If GMitem.Text = "" Then
+        If GMitem.Text <> "" Then
             Status.Text = (GMitem.Text & " materials list created")
         End If
     End Sub

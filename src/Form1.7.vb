@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Rebuilds every output from the current selection and the two text boxes, keeping nothing
     ''' from the previous selection. The unnumbered lines after the resets convert the price and
     ''' quantity text to Double by implicit conversion using the current culture. If either box is
-    ''' empty or not a number, that conversion throws after the resets but before any branch runs.
+    ''' empty or not a number, the status asks for them after the resets and no branch runs.
     ''' The totals then stay at 0 and no item picture is visible.
     ''' </summary>
     Private Sub BMitem_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BMitem.SelectedIndexChanged
@@ -13,7 +13,7 @@ Partial Public Class Form1
         ' rather than the previous item's figures.
         Status.Text = "Ready"
         ' The Integer 0 is converted to the text "0". These zeros remain when no branch matches or
-        ' when reading the input boxes throws.
+        ' when an input box holds no number.
         BMtotalaaneeded.Text = 0
         BMtotalcost.Text = 0
         ' Every picture is hidden before the branches run, so at most one picture is visible
@@ -85,6 +85,7 @@ Partial Public Class Form1
         PHOring.Visible = False
 
 
+        If Not IsNumeric(BMaacost.Text) OrElse Not IsNumeric(BMquantity.Text) Then Status.Text = "Fill in Quantity and Cost" : Exit Sub
         'sets aacost as a number
         Dim aacost As Double = BMaacost.Text
         'sets quantity as a number

@@ -14,8 +14,9 @@ Partial Public Class Form1
     'button executable script for AA Exchange
     Private Sub AAEButton_Click(sender As Object, e As EventArgs) Handles AAEButton.Click
         ' Each box's text is converted to a number on the fly, so an empty or non-numeric box
-        ' throws here and no total is shown. Rates are blue 3, green 5, red 10: 2 blue, 1 green
-        ' and 1 red give 6 + 5 + 10 = 21.
+        ' stops here with a prompt and no total is shown. Rates are blue 3, green 5, red 10: 2
+        ' blue, 1 green and 1 red give 6 + 5 + 10 = 21.
+        If Not IsNumeric(AAEblue.Text) OrElse Not IsNumeric(AAEgreen.Text) OrElse Not IsNumeric(AAEred.Text) Then Status.Text = "Fill in Seal Stones" : Exit Sub
         Dim AAE_ApproveTotal1 As Integer = AAEblue.Text * 3
         Dim AAE_ApproveTotal2 As Integer = AAEgreen.Text * 5
         Dim AAE_ApproveTotal3 As Integer = AAEred.Text * 10

@@ -10,20 +10,19 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' Every assignment from a Text property, and every product with one, converts the string
-        ' at run time. Non-numeric text throws InvalidCastException. Nothing is caught in this
-        ' handler, so the exception leaves it.
-        Dim CostAdenaCRys As Integer, CostCrys1 As Integer, CostCrys2 As Integer, Quantity As Double
+        ' at run time, so the boxes are checked for numbers before any block runs.
+        Dim CostAdenaCRys As Long, CostCrys1 As Long, CostCrys2 As Long, Quantity As Double
         Dim Crys1 As Integer, Crys2 As Integer
-        Dim SumPrise As Integer, FinalPrise As Integer, ADenaPcs As Integer, CrysPcs As Integer
+        Dim SumPrise As Long, FinalPrise As Long, ADenaPcs As Integer, CrysPcs As Integer
         ' Quantity is a Double, so fractional quantities such as 2.5 are accepted. Empty or
-        ' non-numeric text throws InvalidCastException here, before the check below can show its
-        ' message.
-        Quantity = LSQ1.Text
+        ' non-numeric text counts as 0, so the check below shows its message.
+        Quantity = If(IsNumeric(LSQ1.Text), CDbl(LSQ1.Text), 0)
 
         ' In a single-line If, every statement after the colon belongs to Then, so Exit Sub runs
-        ' only when the quantity is below 1. The text is converted to a number for the comparison,
-        ' so "0.5" is rejected and "1" passes. Output boxes keep whatever the previous run wrote.
-        If LSQ1.Text < 1 Then Status.Text = ("Input Quantity") : Exit Sub
+        ' only when the quantity is below 1, so "0.5" is rejected and "1" passes. Output boxes
+        ' keep whatever the previous run wrote.
+        If Quantity < 1 Then Status.Text = ("Input Quantity") : Exit Sub
+        If Not IsNumeric(LS1stCrystalCost.Text) OrElse Not IsNumeric(LS2ndCrystalCost.Text) Then Status.Text = ("Input Crystal Cost") : Exit Sub
 
         ' Names are compared exactly, character for character, with the default binary comparison.
         ' Text that matches no block leaves every output box and Status as the last run left them.
@@ -31,20 +30,17 @@ Partial Public Class Form1
             ' ADenaPcs is the per-item count of the first crystal type and CrysPcs that of the
             ' second. In every block the second is five times the first, e.g. 1075 × 5 = 5375.
             ADenaPcs = 1075 : CrysPcs = 5375
-            ' Converting the price text here makes a non-numeric or empty price throw before any
-            ' output box is written.
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            ' The Double product is rounded into the Integer with ties to even. Quantity 1.5 gives
+            ' The Double product is rounded into the Long with ties to even. Quantity 1.5 gives
             ' 1.5 × 1075 = 1612.5, stored as 1612.
             CostAdenaCRys = (Quantity * ADenaPcs)
             ' CostAdenaCRys is reused for the second crystal count two lines down, so the first
             ' count must be shown and used before it is overwritten.
             Me.TextBox41.Text = CostAdenaCRys
             ' The price text is converted to Double inside the product, so a fractional price such
-            ' as 2.5 is used unrounded; only the product is rounded into the Integer. A product
-            ' above Integer.MaxValue (2,147,483,647) throws OverflowException. For example, 1000
-            ' items need 1,075,000 crystals here, and a price of 2000 gives 2,150,000,000.
+            ' as 2.5 is used unrounded; only the product is rounded into the Long. For example,
+            ' 1000 items need 1,075,000 crystals here, and a price of 2000 gives 2,150,000,000.
             CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
             ' From here on, CostAdenaCRys holds the second crystal count.
@@ -52,10 +48,9 @@ Partial Public Class Form1
             Me.TextBox39.Text = CostAdenaCRys
             CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
-            ' The two costs are added as Integers, so the sum can overflow even when each part
-            ' fits. Dividing by the Double quantity gives a Double, which is rounded to the
-            ' nearest Integer with ties going to even. Example: quantity 2, prices 10 and 2 gives
-            ' 2150 × 10 + 10750 × 2 = 43000, so 21500 each.
+            ' The two costs are added as Longs. Dividing by the Double quantity gives a Double,
+            ' which is rounded to the nearest Long with ties going to even. Example: quantity 2,
+            ' prices 10 and 2 gives 2150 × 10 + 10750 × 2 = 43000, so 21500 each.
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
             ' The total is the unrounded sum, not the per-item price times the quantity. With
@@ -291,8 +286,7 @@ Partial Public Class Form1
         End If
 
         ' 1075 and 5375 are shared by Akat Long Bow, Dark Screamer, Fist Blade, Poleaxe, Sage's
-        ' Staff, Sword of Delusion and War Axe. These are the largest counts here, so these items
-        ' reach the Integer limit first.
+        ' Staff, Sword of Delusion and War Axe. These are the largest counts here.
         If LSweaponANDarmour.Text = "Dark Screamer" Then
             ADenaPcs = 1075 : CrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text

@@ -10,6 +10,10 @@ Public Class BlacksmithTests
             d.Form.AAEButton.PerformClick()
             Assert.Equal("21", d.Form.AAEtotal.Text)
             Assert.Equal("21 Ancient Adena exchanged", d.Form.Status.Text)
+
+            d.Form.AAEgreen.Text = ""
+            d.Form.AAEButton.PerformClick()
+            Assert.Equal("Fill in Seal Stones", d.Form.Status.Text)
         End Using
     End Sub
 
@@ -24,6 +28,12 @@ Public Class BlacksmithTests
             Assert.Equal("564000", d.Form.BMtotalcost.Text)
             Assert.Equal("Unsealed 1 Imperial Crusader Shield", d.Form.Status.Text)
             Assert.True(d.Form.ICshield.Visible)
+
+            d.Form.BMquantity.Text = ""
+            d.Form.BMitem.SelectedItem = "Imperial Crusader Gaiters"
+            Assert.Equal("Fill in Quantity and Cost", d.Form.Status.Text)
+            Assert.Equal("0", d.Form.BMtotalcost.Text)
+            Assert.False(d.Form.ICshield.Visible)
         End Using
     End Sub
 End Class

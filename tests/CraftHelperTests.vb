@@ -12,6 +12,12 @@ Public Class CraftHelperTests
             Assert.Equal("200", d.Form.A5.Text)
             Assert.Equal("200", d.Form.CHtotal.Text)
             Assert.Equal("Ready", d.Form.Status.Text)
+
+            d.Form.B1.Text = ""
+            d.Form.A1.Text = "160"
+            d.ClickOn(d.Form.A3)
+            Assert.Equal("Fill in every cell", d.Form.Status.Text)
+            Assert.Equal("50", d.Form.A4.Text)
         End Using
     End Sub
 

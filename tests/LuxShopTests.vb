@@ -54,16 +54,30 @@ Public Class LuxShopTests
     End Sub
 
     <Fact>
-    Public Sub BothCalculatorsRefuseAQuantityBelowOne()
+    Public Sub BothCalculatorsRefuseAMissingOrLowQuantityAndAMissingCost()
         Using d As New FormDriver
             Calculate(d, "Aquastone Necklace", "0")
             Assert.Equal("Input Quantity", d.Form.Status.Text)
             Assert.Equal("0", d.Form.TextBox36.Text)
+            Calculate(d, "Aquastone Necklace", "")
+            Assert.Equal("Input Quantity", d.Form.Status.Text)
+            d.Form.LSQ1.Text = "3"
+            d.Form.LS2ndCrystalCost.Text = ""
+            d.Form.Button9.PerformClick()
+            Assert.Equal("Input Crystal Cost", d.Form.Status.Text)
 
             d.Form.LSsoulcrystals.SelectedItem = "Blue lvl (10)"
             d.Form.LSQ2.Text = "0"
             d.Form.Button10.PerformClick()
             Assert.Equal("Input Quantity", d.Form.Status.Text)
+            d.Form.LSQ2.Text = ""
+            d.Form.Button10.PerformClick()
+            Assert.Equal("Input Quantity", d.Form.Status.Text)
+            d.Form.LSQ2.Text = "2"
+            d.Form.LS3rdCrystalCost.Text = ""
+            d.Form.Button10.PerformClick()
+            Assert.Equal("Input Crystal Cost", d.Form.Status.Text)
+            Assert.Equal("0", d.Form.TextBox36.Text)
         End Using
     End Sub
 End Class

@@ -31,18 +31,36 @@ Public Class MerchantTests
             Calculate(d, "Weapon Enchant D", "0")
             Assert.Equal("Fill in Quantity", d.Form.Status.Text)
             Assert.False(d.Form.MMewd.Visible)
+
+            Calculate(d, "Weapon Enchant D", "")
+            Assert.Equal("Fill in Quantity", d.Form.Status.Text)
+
+            d.Form.MMquantity.Text = "3"
+            d.Form.MMscrollcost.Text = ""
+            d.Form.MMcalculate.PerformClick()
+            Assert.Equal("Fill in Costs", d.Form.Status.Text)
+            Assert.Equal(Color.Red, d.Form.Status.ForeColor)
         End Using
     End Sub
 
     <Fact>
     Public Sub SellShowsProfit()
         Using d As New FormDriver
+            ' Before a calculation the total cost is 0, so there is no percentage to show.
+            d.OpenTab(d.Form.TabPage2)
+            d.Form.MMsell.PerformClick()
+            Assert.Equal("Ready", d.Form.Status.Text)
+
             Calculate(d, "Weapon Enchant D", "3")
             d.Form.MMsalesprice.Text = "30000"
             d.Form.MMsell.PerformClick()
             Assert.Equal("4800", d.Form.MMprofitperitem.Text)
             Assert.Equal("14400", d.Form.MMtotalprofit.Text)
             Assert.Equal("Making 19.05% Profit       (Cost: 75600  Profit: 14400)", d.Form.Status.Text)
+
+            d.Form.MMcosteach.Text = "25200.5"
+            d.Form.MMsell.PerformClick()
+            Assert.Equal("4799.5", d.Form.MMprofitperitem.Text)
         End Using
     End Sub
 End Class

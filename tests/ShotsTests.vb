@@ -54,6 +54,15 @@ Public Class ShotsTests
             Assert.Equal("Minimum Craft Ammount is 156", d.Form.Status.Text)
             Assert.Equal({"0", "0", "0", "0"}, Totals(d))
             Assert.False(d.Form.SCDSS.Visible)
+
+            Calculate(d, "D", "Soul Shot", "Number of Shots", "")
+            Assert.Equal("Fill in Number of Shots", d.Form.Status.Text)
+
+            d.Form.SCmultiplyer.Text = "1000"
+            d.Form.SCorecost.Text = ""
+            d.Form.SCcalculate.PerformClick()
+            Assert.Equal("Fill in Costs", d.Form.Status.Text)
+            Assert.Equal(Color.Red, d.Form.Status.ForeColor)
         End Using
     End Sub
 
@@ -90,6 +99,25 @@ Public Class ShotsTests
             Assert.Equal("Making a loss upon sale", d.Form.Status.Text)
             Assert.Equal(Color.Red, d.Form.SCtotalprofit.ForeColor)
             Assert.Equal(Color.Red, d.Form.Status.ForeColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SellKeepsAFractionalCostAndSkipsMissingFigures()
+        Using d As New FormDriver
+            Calculate(d, "D", "Soul Shot", "Number of Crystals", "10")
+            d.Form.SCcostpershot.Text = "0.4"
+            d.Form.SCsalesprice.Text = "1"
+            d.Form.SCsell.PerformClick()
+            Assert.Equal("0.6", d.Form.SCprofitpershot.Text)
+            Assert.Equal("936", d.Form.SCtotalprofit.Text)
+
+            d.Form.SCsalesprice.Text = ""
+            d.Form.SCsell.PerformClick()
+            d.Form.SCsalesprice.Text = "5"
+            d.Form.SCtotalcost.Text = "0"
+            d.Form.SCsell.PerformClick()
+            Assert.Equal("936", d.Form.SCtotalprofit.Text)
         End Using
     End Sub
 End Class
