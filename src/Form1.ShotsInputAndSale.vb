@@ -25,27 +25,27 @@ Partial Public Class Form1
         ' Nothing is updated unless every box read here holds a number, the cost per shot is above
         ' zero and the total cost, which the percentage divides by, is not zero.
         If IsNumeric(SCcostpershot.Text) AndAlso SCcostpershot.Text > 0 AndAlso IsNumeric(SCsalesprice.Text) AndAlso IsNumeric(SCtotalcreated.Text) AndAlso IsNumeric(SCtotalcost.Text) AndAlso SCtotalcost.Text <> 0 Then
-            Dim result As Double
+            Dim profitpershot As Double
             Dim roundedpercent As String
-            Dim localHL2 As String
+            Dim totalprofit As String
             ' Price and cost keep their fractions, so a cost of 0.4 per shot is not rounded away.
-            Dim input1 As Double = SCsalesprice.Text
-            Dim input2 As Double = SCcostpershot.Text
-            Dim input3 As Integer = SCtotalcreated.Text
-            result = (input1 - input2)
-            SCprofitpershot.Text = result
+            Dim salesprice As Double = SCsalesprice.Text
+            Dim costpershot As Double = SCcostpershot.Text
+            Dim totalcreated As Integer = SCtotalcreated.Text
+            profitpershot = (salesprice - costpershot)
+            SCprofitpershot.Text = profitpershot
 
             ' Profit per shot times pieces made, kept as text for the status message; 5 per shot
             ' over 100 pieces gives "500".
-            localHL2 = result * input3
-            SCtotalprofit.Text = localHL2
+            totalprofit = profitpershot * totalcreated
+            SCtotalprofit.Text = totalprofit
 
             ' Total cost stays as text and is converted only when it divides the profit; 500 over
             ' 2000 shows as 25 after rounding to two places.
-            Dim localTP As String = SCtotalcost.Text()
+            Dim totalcost As String = SCtotalcost.Text
 
             'Percent Profit
-            roundedpercent = (Decimal.Round(((localHL2 / localTP) * 100), 2, MidpointRounding.AwayFromZero))
+            roundedpercent = (Decimal.Round(((totalprofit / totalcost) * 100), 2, MidpointRounding.AwayFromZero))
 
             ' A total profit of exactly zero takes the profit branch, giving black text and a 0%
             ' message.
@@ -58,7 +58,7 @@ Partial Public Class Form1
                 SCprofitpershot.ForeColor = Color.Black
                 SCtotalprofit.ForeColor = Color.Black
                 Status.ForeColor = Color.Black
-                Status.Text = "Making " + roundedpercent + "% Profit       (Cost: " + localTP + "  Profit: " + localHL2 + ")"
+                Status.Text = "Making " + roundedpercent + "% Profit       (Cost: " + totalcost + "  Profit: " + totalprofit + ")"
             End If
         End If
     End Sub
