@@ -7,31 +7,31 @@ Partial Public Class Form1
     ''' number and the total cost, which the percentage divides by, is not zero.
     ''' </summary>
     Private Sub MMsell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MMsell.Click
-        Dim scoststring, spricestring, sprofitstring As String
+        Dim scoststring, spercentstring, sprofitstring As String
         Dim sprofitdouble As Double
-        ' Price and cost keep their fractions. Despite its name the quantity is an Integer,
+        ' Price and cost keep their fractions. The quantity is an Integer,
         ' rounded as it is read using banker's rounding: 2.5 becomes 2 and 3.5 becomes 4.
-        Dim spricedouble, scostdouble As Double, squantityinteger, squantitydouble As Integer
+        Dim spricedouble, scostdouble As Double, squantityinteger As Integer
         If Not IsNumeric(MMsalesprice.Text) OrElse Not IsNumeric(MMcosteach.Text) OrElse Not IsNumeric(MMquantity.Text) OrElse Not IsNumeric(MMtotalcost.Text) OrElse MMtotalcost.Text = 0 Then Exit Sub
         ' Text is converted with the current culture, so the decimal and group separators follow
         ' the Windows regional settings.
         spricedouble = MMsalesprice.Text
         scostdouble = MMcosteach.Text
-        squantitydouble = MMquantity.Text
+        squantityinteger = MMquantity.Text
         ' Example: a price of 120 and a cost of 100 give a profit of 20 per item. With a quantity
         ' of 5 the total profit is 100.
         sprofitdouble = spricedouble - scostdouble
         MMprofitperitem.Text = sprofitdouble
         ' The product is a Double, so a large quantity can't overflow here. It is kept as text and
         ' converted back to a number for the division below.
-        sprofitstring = sprofitdouble * squantitydouble
+        sprofitstring = sprofitdouble * squantityinteger
         MMtotalprofit.Text = sprofitstring
         ' The total cost is taken as typed. Nothing here derives it from cost and quantity, so the
         ' percentage is relative to whatever that box holds.
         scoststring = MMtotalcost.Text
         ' Gives total profit over total cost as a percentage, rounded to two places. A total
         ' profit of 100 on a total cost of 500 gives 20, and 1 on 3 gives 33.33.
-        spricestring = Decimal.Round(CDec((sprofitstring / scoststring) * 100), 2, MidpointRounding.AwayFromZero)
+        spercentstring = Decimal.Round((sprofitstring / scoststring) * 100, 2, MidpointRounding.AwayFromZero)
         ' The text is converted back to a number for this comparison. A total profit of exactly
         ' zero takes the profit branch and shows 0%.
         If MMtotalprofit.Text < 0 Then
@@ -45,7 +45,7 @@ Partial Public Class Form1
             Status.ForeColor = Drawing.Color.Black
             ' Cost and profit appear exactly as held in the text. The cost is shown as typed and
             ' the total profit as formatted from the Double.
-            Status.Text = "Making " & spricestring & "% Profit       " & "(Cost: " & scoststring & "  Profit: " & sprofitstring & ")"
+            Status.Text = "Making " & spercentstring & "% Profit       " & "(Cost: " & scoststring & "  Profit: " & sprofitstring & ")"
         End If
     End Sub
 
@@ -55,21 +55,17 @@ Partial Public Class Form1
     ''' cell-5 values.
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Dim a1integer, a2integer, a3integer, a4integer, a5integer, a6integer, a7integer, a8integer, a9integer As Integer
-        Dim a10integer, a11integer, a12integer, a13integer, a14integer, a15integer, a16integer, a17integer, a18integer As Integer
-        Dim a19integer, a20integer, a21integer, a22integer, a23integer, a24integer, a25integer, a26integer, a27integer As Integer
-        Dim a28integer, a29integer, a30integer, a31integer, a32integer, a33integer, a34integer, a35integer, a36integer As Integer
-        Dim a37integer, a38integer, a39integer, a40integer, a41integer, a42integer, a43integer, a44integer, a45integer As Integer
-        Dim a46integer, a47integer, a48integer, a49integer, a50integer, a51integer, a52integer, a53integer, a54integer As Integer
-        Dim a55integer, a56integer, a57integer, a58integer, a59integer, a60integer, a61integer, a62integer, a63integer As Integer
-        Dim a64integer, a65integer, a66integer, a67integer, a68integer, a69integer, a70integer, a71integer, a72integer As Integer
-        Dim a73integer, a74integer, a75integer, a76integer, a77integer, a78integer, a79integer, a80integer, a81integer As Integer
-        Dim a82integer, a83integer, a84integer, a85integer, a86integer, a87integer, a88integer, a89integer, a90integer As Integer
-        Dim a91integer, a92integer, a93integer, a94integer, a95integer, a96integer, a97integer, a98integer, a99integer As Integer
+        Dim a1integer, a2integer, a3integer, a4integer, a5integer, b1integer, b2integer, b3integer, b4integer As Integer
+        Dim b5integer, c1integer, c2integer, c3integer, c4integer, c5integer, d1integer, d2integer, d3integer As Integer
+        Dim d4integer, d5integer, e1integer, e2integer, e3integer, e4integer, e5integer, f1integer, f2integer As Integer
+        Dim f3integer, f4integer, f5integer, g1integer, g2integer, g3integer, g4integer, g5integer, h1integer As Integer
+        Dim h2integer, h3integer, h4integer, h5integer, i1integer, i2integer, i3integer, i4integer, i5integer As Integer
+        Dim j1integer, j2integer, j3integer, j4integer, j5integer, k1integer, k2integer, k3integer, k4integer As Integer
+        Dim k5integer, l1integer, l2integer, l3integer, l4integer, l5integer As Integer
         Dim calca4integer, calca5integer, calcb4integer, calcb5integer, calcc4integer, calcc5integer, calcd4integer, calcd5integer As Integer
         Dim calce4integer, calce5integer, calcf4integer, calcf5integer, calcg4integer, calcg5integer, calch4integer, calch5integer As Integer
         Dim calci4integer, calci5integer, calcj4integer, calcj5integer, calck4integer, calck5integer, calcl4integer, calcl5integer As Integer
-        Dim calcttintegtest1 As Integer
+        Dim calctotalinteger As Integer
 
         ' Every cell is converted to Integer, including the computed 4 and 5 cells, so an empty or
         ' non-numeric cell anywhere stops here with a prompt and leaves the grid unchanged.
@@ -80,61 +76,61 @@ Partial Public Class Form1
         a3integer = A3.Text
         a4integer = A4.Text
         a5integer = A5.Text
-        a6integer = B1.Text
-        a7integer = B2.Text
-        a8integer = B3.Text
-        a9integer = B4.Text
-        a10integer = B5.Text
-        a11integer = C1.Text
-        a12integer = C2.Text
-        a13integer = C3.Text
-        a14integer = C4.Text
-        a15integer = C5.Text
-        a16integer = D1.Text
-        a17integer = D2.Text
-        a18integer = D3.Text
-        a19integer = D4.Text
-        a20integer = D5.Text
-        a21integer = E1.Text
-        a22integer = E2.Text
-        a23integer = E3.Text
-        a24integer = E4.Text
-        a25integer = E5.Text
-        a26integer = F1.Text
-        a27integer = F2.Text
-        a28integer = F3.Text
-        a29integer = F4.Text
-        a30integer = F5.Text
-        a31integer = G1.Text
-        a32integer = G2.Text
-        a33integer = G3.Text
-        a34integer = G4.Text
-        a35integer = G5.Text
-        a36integer = H1.Text
-        a37integer = H2.Text
-        a38integer = H3.Text
-        a39integer = H4.Text
-        a40integer = H5.Text
-        a41integer = I1.Text
-        a42integer = I2.Text
-        a43integer = I3.Text
-        a44integer = I4.Text
-        a45integer = I5.Text
-        a46integer = J1.Text
-        a47integer = J2.Text
-        a48integer = J3.Text
-        a49integer = J4.Text
-        a50integer = J5.Text
-        a51integer = K1.Text
-        a52integer = K2.Text
-        a53integer = K3.Text
-        a54integer = K4.Text
-        a55integer = K5.Text
-        a56integer = L1.Text
-        a57integer = L2.Text
-        a58integer = L3.Text
-        a59integer = L4.Text
-        a60integer = L5.Text
+        b1integer = B1.Text
+        b2integer = B2.Text
+        b3integer = B3.Text
+        b4integer = B4.Text
+        b5integer = B5.Text
+        c1integer = C1.Text
+        c2integer = C2.Text
+        c3integer = C3.Text
+        c4integer = C4.Text
+        c5integer = C5.Text
+        d1integer = D1.Text
+        d2integer = D2.Text
+        d3integer = D3.Text
+        d4integer = D4.Text
+        d5integer = D5.Text
+        e1integer = E1.Text
+        e2integer = E2.Text
+        e3integer = E3.Text
+        e4integer = E4.Text
+        e5integer = E5.Text
+        f1integer = F1.Text
+        f2integer = F2.Text
+        f3integer = F3.Text
+        f4integer = F4.Text
+        f5integer = F5.Text
+        g1integer = G1.Text
+        g2integer = G2.Text
+        g3integer = G3.Text
+        g4integer = G4.Text
+        g5integer = G5.Text
+        h1integer = H1.Text
+        h2integer = H2.Text
+        h3integer = H3.Text
+        h4integer = H4.Text
+        h5integer = H5.Text
+        i1integer = I1.Text
+        i2integer = I2.Text
+        i3integer = I3.Text
+        i4integer = I4.Text
+        i5integer = I5.Text
+        j1integer = J1.Text
+        j2integer = J2.Text
+        j3integer = J3.Text
+        j4integer = J4.Text
+        j5integer = J5.Text
+        k1integer = K1.Text
+        k2integer = K2.Text
+        k3integer = K3.Text
+        k4integer = K4.Text
+        k5integer = K5.Text
+        l1integer = L1.Text
+        l2integer = L2.Text
+        l3integer = L3.Text
+        l4integer = L4.Text
+        l5integer = L5.Text
 
         ' Example: A1 = 150, A2 = 100 and A3 = 4 give A4 = 50 and A5 = 200.
         calca4integer = a1integer - a2integer
@@ -146,77 +142,77 @@ Partial Public Class Form1
         calca5integer = a3integer * calca4integer
         A5.Text = calca5integer
 
-        calcb4integer = a6integer - a7integer
+        calcb4integer = b1integer - b2integer
         B4.Text = calcb4integer
 
-        calcb5integer = a8integer * calcb4integer
+        calcb5integer = b3integer * calcb4integer
         B5.Text = calcb5integer
 
-        calcc4integer = a11integer - a12integer
+        calcc4integer = c1integer - c2integer
         C4.Text = calcc4integer
 
-        calcc5integer = a13integer * calcc4integer
+        calcc5integer = c3integer * calcc4integer
         C5.Text = calcc5integer
 
-        calcd4integer = a16integer - a17integer
+        calcd4integer = d1integer - d2integer
         D4.Text = calcd4integer
 
-        calcd5integer = a18integer * calcd4integer
+        calcd5integer = d3integer * calcd4integer
         D5.Text = calcd5integer
 
-        calce4integer = a21integer - a22integer
+        calce4integer = e1integer - e2integer
         E4.Text = calce4integer
 
-        calce5integer = a23integer * calce4integer
+        calce5integer = e3integer * calce4integer
         E5.Text = calce5integer
 
-        calcf4integer = a26integer - a27integer
+        calcf4integer = f1integer - f2integer
         F4.Text = calcf4integer
 
-        calcf5integer = a28integer * calcf4integer
+        calcf5integer = f3integer * calcf4integer
         F5.Text = calcf5integer
 
-        calcg4integer = a31integer - a32integer
+        calcg4integer = g1integer - g2integer
         G4.Text = calcg4integer
 
-        calcg5integer = a33integer * calcg4integer
+        calcg5integer = g3integer * calcg4integer
         G5.Text = calcg5integer
 
-        calch4integer = a36integer - a37integer
+        calch4integer = h1integer - h2integer
         H4.Text = calch4integer
 
-        calch5integer = a38integer * calch4integer
+        calch5integer = h3integer * calch4integer
         H5.Text = calch5integer
 
-        calci4integer = a41integer - a42integer
+        calci4integer = i1integer - i2integer
         I4.Text = calci4integer
 
-        calci5integer = a43integer * calci4integer
+        calci5integer = i3integer * calci4integer
         I5.Text = calci5integer
 
-        calcj4integer = a46integer - a47integer
+        calcj4integer = j1integer - j2integer
         J4.Text = calcj4integer
 
-        calcj5integer = a48integer * calcj4integer
+        calcj5integer = j3integer * calcj4integer
         J5.Text = calcj5integer
 
-        calck4integer = a51integer - a52integer
+        calck4integer = k1integer - k2integer
         K4.Text = calck4integer
 
-        calck5integer = a53integer * calck4integer
+        calck5integer = k3integer * calck4integer
         K5.Text = calck5integer
 
-        calcl4integer = a56integer - a57integer
+        calcl4integer = l1integer - l2integer
         L4.Text = calcl4integer
 
-        calcl5integer = a58integer * calcl4integer
+        calcl5integer = l3integer * calcl4integer
         L5.Text = calcl5integer
 
         ' The sum is also an Integer and throws on overflow. In that case CHtotal keeps its
         ' previous value.
-        calcttintegtest1 = (calca5integer + calcb5integer + calcc5integer + calcd5integer + calce5integer + calcf5integer + _
+        calctotalinteger = (calca5integer + calcb5integer + calcc5integer + calcd5integer + calce5integer + calcf5integer + _
                                   calcg5integer + calch5integer + calci5integer + calcj5integer + calck5integer + calcl5integer)
-        CHtotal.Text = calcttintegtest1
+        CHtotal.Text = calctotalinteger
 
         ' Replaces any message left by the sale calculation or the materials list.
         Status.Text = "Ready"
