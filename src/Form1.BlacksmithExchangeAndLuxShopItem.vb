@@ -17,13 +17,13 @@ Partial Public Class Form1
         ' stops here with a prompt and no total is shown. Rates are blue 3, green 5, red 10: 2
         ' blue, 1 green and 1 red give 6 + 5 + 10 = 21.
         If Not IsNumeric(AAEblue.Text) OrElse Not IsNumeric(AAEgreen.Text) OrElse Not IsNumeric(AAEred.Text) Then Status.Text = "Fill in Seal Stones" : Exit Sub
-        Dim AAE_ApproveTotal1 As Integer = AAEblue.Text * 3
-        Dim AAE_ApproveTotal2 As Integer = AAEgreen.Text * 5
-        Dim AAE_ApproveTotal3 As Integer = AAEred.Text * 10
-        Dim AAE_ApproveTotal As Integer = CInt(AAE_ApproveTotal1 + AAE_ApproveTotal2 + AAE_ApproveTotal3)
+        Dim AAE_BlueTotal As Integer = AAEblue.Text * 3
+        Dim AAE_GreenTotal As Integer = AAEgreen.Text * 5
+        Dim AAE_RedTotal As Integer = AAEred.Text * 10
+        Dim AAE_Total As Integer = AAE_BlueTotal + AAE_GreenTotal + AAE_RedTotal
 
-        AAEtotal.Text = AAE_ApproveTotal
-        Status.Text = AAE_ApproveTotal & " Ancient Adena exchanged"
+        AAEtotal.Text = AAE_Total
+        Status.Text = AAE_Total & " Ancient Adena exchanged"
     End Sub
 
     ''' <summary>
