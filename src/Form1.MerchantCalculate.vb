@@ -44,11 +44,11 @@ Partial Public Class Form1
                 Status.ForeColor = Color.Red
             Else
                 'set up all variables
-                Dim score As Integer
-                ' CInt rounds to a whole number and sends halves to the even neighbour, so a
-                ' scroll price of 2.5 is used as 2 and 3.5 as 4. Every scroll figure below uses
-                ' this rounded price.
-                score = CInt(MMscrollcost.Text)
+                Dim scrollcost As Integer
+                ' The conversion to Integer rounds to a whole number and sends halves to the even
+                ' neighbour, so a scroll price of 2.5 is used as 2 and 3.5 as 4. Every scroll figure
+                ' below uses this rounded price.
+                scrollcost = MMscrollcost.Text
                 Dim aac As Double
                 ' Unlike the scroll price, the currency price keeps its fraction.
                 aac = MMaacost.Text
@@ -77,7 +77,7 @@ Partial Public Class Form1
                     Dim totsc As Integer
                     ' This is Integer multiplication, so a product beyond 2,147,483,647 raises an
                     ' overflow rather than showing a value.
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -98,16 +98,16 @@ Partial Public Class Form1
                     Dim ept As Double
                     ' This is the cost of one item, built from unit values: the scroll count times
                     ' the whole-number scroll price, plus the currency count times the currency
-                    ' price. Weapon Enchant D with score 2 and aac 0.5 gives 100 * 2 + 50000 * 0.5
+                    ' price. Weapon Enchant D with scrollcost 2 and aac 0.5 gives 100 * 2 + 50000 * 0.5
                     ' = 25200.
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
                     Dim tot As Double
                     ' The total is the rounded per-item cost times the quantity, not the sum of
                     ' the two total fields, so rounding is applied to each item and again to the
-                    ' product. With Weapon Enchant D, score 2, aac 0.5 and quantity 3, ept is
+                    ' product. With Weapon Enchant D, scrollcost 2, aac 0.5 and quantity 3, ept is
                     ' 25200 and tot is 75600, which matches 600 + 75000.
                     tot = Decimal.Round(ept * qua, 2, MidpointRounding.AwayFromZero)
                     MMtotalcost.Text = tot
@@ -130,7 +130,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -142,7 +142,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -165,7 +165,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -177,7 +177,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -200,7 +200,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -212,7 +212,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -236,7 +236,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -248,7 +248,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -271,7 +271,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -283,7 +283,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -306,7 +306,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -318,7 +318,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -346,7 +346,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
                     totaaq = aaq * qua
@@ -357,7 +357,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -380,7 +380,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
                     totaaq = aaq * qua
@@ -391,7 +391,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -414,7 +414,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
                     totaaq = aaq * qua
@@ -425,7 +425,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -448,7 +448,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
                     totaaq = aaq * qua
@@ -459,7 +459,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -485,7 +485,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
                     totaaq = aaq * qua
@@ -496,7 +496,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -519,7 +519,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -531,7 +531,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -555,7 +555,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -567,7 +567,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -590,7 +590,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -602,7 +602,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -625,7 +625,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -637,7 +637,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
 
@@ -660,7 +660,7 @@ Partial Public Class Form1
                     MMtotalscrollquantity.Text = totscrollq
 
                     Dim totsc As Integer
-                    totsc = score * totscrollq
+                    totsc = scrollcost * totscrollq
                     MMtotalscrollcost.Text = totsc
 
 
@@ -672,7 +672,7 @@ Partial Public Class Form1
                     MMtotalaacost.Text = totaac
 
                     Dim ept As Double
-                    ept = Decimal.Round(sq * score + aaq * aac, 2, MidpointRounding.AwayFromZero)
+                    ept = Decimal.Round(sq * scrollcost + aaq * aac, 2, MidpointRounding.AwayFromZero)
                     MMcosteach.Text = ept
 
                     Dim tot As Double
