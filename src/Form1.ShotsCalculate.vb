@@ -52,7 +52,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -74,17 +74,16 @@ Partial Public Class Form1
                 ' Label1.Text selects the mode and must equal one of the three strings exactly.
                 ' When none matches, the outputs keep their previous values.
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    ' crystalneeded is the craft count here, so craftcost is charged once per
-                    ' craft. For example, 10 crystals with ore 50, crystal 100 and craft 200 gives
-                    ' 30*50 + 10*100 + 10*200 = 4500, for 1560 shots.
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    ' craftcost is charged once per craft. For example, 10 crystals with ore 50,
+                    ' crystal 100 and craft 200 gives 30*50 + 10*100 + 10*200 = 4500, for 1560 shots.
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     ' The output text is read back as a number here. This only stops when the
                     ' crystal count rounds to zero crafts. With count 1 the earlier check for
@@ -115,15 +114,15 @@ Partial Public Class Form1
                     ' output can land above or below the request. For example, 1000 shots gives
                     ' 6.41, which becomes 6 crafts, 936 shots and 18 ore. 250 shots gives 1.60,
                     ' which becomes 2 crafts and 312 shots.
-                    crystalneeded = SCmultiplyer.Text / 156
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 156
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    ' crystalneeded holds crafts here as well, so craftcost is charged per craft.
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    ' craftcost is charged once per craft here as well.
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 156
+                    totalcreated = craftsneeded * 156
                     SCtotalcreated.Text = totalcreated
                     ' This compares the raw request, not the rounded craft count. So 100 shots,
                     ' which would round to 1 craft, is still refused. The outputs above are
@@ -158,7 +157,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -176,14 +175,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -203,14 +202,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 476
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 476
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 476
+                    totalcreated = craftsneeded * 476
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 476 Then
                         Status.ForeColor = Color.Red
@@ -230,7 +229,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -248,14 +247,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -275,14 +274,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 450
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 450
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 450
+                    totalcreated = craftsneeded * 450
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 450 Then
                         Status.ForeColor = Color.Red
@@ -302,7 +301,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -320,14 +319,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -347,14 +346,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 300
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 300
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 300
+                    totalcreated = craftsneeded * 300
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 300 Then
                         Status.ForeColor = Color.Red
@@ -374,7 +373,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -392,14 +391,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -419,14 +418,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 350
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 350
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 350
+                    totalcreated = craftsneeded * 350
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 350 Then
                         Status.ForeColor = Color.Red
@@ -447,7 +446,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -465,14 +464,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -492,14 +491,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 100
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 100
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 100
+                    totalcreated = craftsneeded * 100
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 100 Then
                         Status.ForeColor = Color.Red
@@ -521,7 +520,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -539,14 +538,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -566,14 +565,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 200
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 200
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 200
+                    totalcreated = craftsneeded * 200
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 200 Then
                         Status.ForeColor = Color.Red
@@ -593,7 +592,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -611,14 +610,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -638,14 +637,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 150
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 150
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 150
+                    totalcreated = craftsneeded * 150
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 150 Then
                         Status.ForeColor = Color.Red
@@ -665,7 +664,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -683,14 +682,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -710,14 +709,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 200
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 200
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 200
+                    totalcreated = craftsneeded * 200
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 200 Then
                         Status.ForeColor = Color.Red
@@ -737,7 +736,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -755,14 +754,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -782,14 +781,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 200
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 200
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded
+                    crystalsneeded = craftsneeded
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 200
+                    totalcreated = craftsneeded * 200
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 200 Then
                         Status.ForeColor = Color.Red
@@ -810,7 +809,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -832,16 +831,16 @@ Partial Public Class Form1
                     ' half to even. 5 crystals gives 2.5, so 2 crafts using 4 crystals. 3 crystals
                     ' gives 1.5, so 2 crafts needing 4, which the check after the branches
                     ' reports. 1 crystal gives 0.5, so 0 crafts, which is caught below.
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
                     ' Can be fewer than entered after rounding down. For example, 5 crystals with
                     ' 2 per craft uses 4.
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -861,14 +860,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 100
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 100
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 100
+                    totalcreated = craftsneeded * 100
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 100 Then
                         Status.ForeColor = Color.Red
@@ -888,7 +887,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -906,14 +905,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -933,14 +932,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 200
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 200
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 200
+                    totalcreated = craftsneeded * 200
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 200 Then
                         Status.ForeColor = Color.Red
@@ -960,7 +959,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -978,14 +977,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -1005,14 +1004,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 100
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 100
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 100
+                    totalcreated = craftsneeded * 100
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 100 Then
                         Status.ForeColor = Color.Red
@@ -1032,7 +1031,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -1050,14 +1049,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -1077,14 +1076,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 200
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 200
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 200
+                    totalcreated = craftsneeded * 200
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 200 Then
                         Status.ForeColor = Color.Red
@@ -1104,7 +1103,7 @@ Partial Public Class Form1
                 Dim count As Integer
                 Dim ore As Integer
                 Dim oreneeded As Integer
-                Dim crystalneeded As Integer
+                Dim craftsneeded As Integer
                 Dim crystalsneeded As Integer
                 Dim itemneeded As Integer
                 Dim totalcreated As Integer
@@ -1122,14 +1121,14 @@ Partial Public Class Form1
                 crystalcost = SCcrystalcost.Text
                 craftcost = SCcraftcost.Text
                 If Label1.Text = "Number of Crystals" Then
-                    crystalneeded = SCmultiplyer.Text / count
-                    oreneeded = crystalneeded * ore
+                    craftsneeded = SCmultiplyer.Text / count
+                    oreneeded = craftsneeded * ore
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * itemneeded
+                    totalcreated = craftsneeded * itemneeded
                     SCtotalcreated.Text = totalcreated
                     If SCtotalcreated.Text < itemneeded Then
                         Status.ForeColor = Color.Red
@@ -1149,14 +1148,14 @@ Partial Public Class Form1
                     SCtotalcreated.Text = totalcreated
                 End If
                 If Label1.Text = "Number of Shots" Then
-                    crystalneeded = SCmultiplyer.Text / 200
-                    oreneeded = ore * crystalneeded
+                    craftsneeded = SCmultiplyer.Text / 200
+                    oreneeded = ore * craftsneeded
                     SCtotaloreneeded.Text = oreneeded
-                    crystalsneeded = crystalneeded * count
+                    crystalsneeded = craftsneeded * count
                     SCtotalcrystalsneeded.Text = crystalsneeded
-                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * crystalneeded)
+                    totalcost = (oreneeded * orecost) + (crystalsneeded * crystalcost) + (craftcost * craftsneeded)
                     SCtotalcost.Text = totalcost
-                    totalcreated = crystalneeded * 200
+                    totalcreated = craftsneeded * 200
                     SCtotalcreated.Text = totalcreated
                     If SCmultiplyer.Text < 200 Then
                         Status.ForeColor = Color.Red
