@@ -11,9 +11,9 @@ Partial Public Class Form1
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' Every assignment from a Text property, and every product with one, converts the string
         ' at run time, so the boxes are checked for numbers before any block runs.
-        Dim CostAdenaCRys As Long, CostCrys1 As Long, CostCrys2 As Long, Quantity As Double
+        Dim CrysCount As Long, CostCrys1 As Long, CostCrys2 As Long, Quantity As Double
         Dim Crys1 As Integer, Crys2 As Integer
-        Dim SumPrise As Long, FinalPrise As Long, ADenaPcs As Integer, CrysPcs As Integer
+        Dim SumPrise As Long, FinalPrise As Long, FirstCrysPcs As Integer, SecondCrysPcs As Integer
         ' Quantity is a Double, so fractional quantities such as 2.5 are accepted. Empty or
         ' non-numeric text counts as 0, so the check below shows its message.
         Quantity = If(IsNumeric(LSQ1.Text), CDbl(LSQ1.Text), 0)
@@ -27,26 +27,26 @@ Partial Public Class Form1
         ' Names are compared exactly, character for character, with the default binary comparison.
         ' Text that matches no block leaves every output box and Status as the last run left them.
         If LSweaponANDarmour.Text = "Akat Long Bow" Then
-            ' ADenaPcs is the per-item count of the first crystal type and CrysPcs that of the
-            ' second. In every block the second is five times the first, e.g. 1075 × 5 = 5375.
-            ADenaPcs = 1075 : CrysPcs = 5375
+            ' FirstCrysPcs and SecondCrysPcs are the per-item counts of the two crystal types. In
+            ' every block the second is five times the first, e.g. 1075 × 5 = 5375.
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
             ' The Double product is rounded into the Long with ties to even. Quantity 1.5 gives
             ' 1.5 × 1075 = 1612.5, stored as 1612.
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            ' CostAdenaCRys is reused for the second crystal count two lines down, so the first
+            CrysCount = (Quantity * FirstCrysPcs)
+            ' CrysCount is reused for the second crystal count two lines down, so the first
             ' count must be shown and used before it is overwritten.
-            Me.TextBox41.Text = CostAdenaCRys
+            Me.TextBox41.Text = CrysCount
             ' The price text is converted to Double inside the product, so a fractional price such
             ' as 2.5 is used unrounded; only the product is rounded into the Long. For example,
             ' 1000 items need 1,075,000 crystals here, and a price of 2000 gives 2,150,000,000.
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            ' From here on, CostAdenaCRys holds the second crystal count.
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            ' From here on, CrysCount holds the second crystal count.
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             ' The two costs are added as Longs. Dividing by the Double quantity gives a Double,
             ' which is rounded to the nearest Long with ties going to even. Example: quantity 2,
@@ -65,16 +65,16 @@ Partial Public Class Form1
         ' Same steps with smaller counts. Quantity 3 gives 156 first crystals and 780 second; with
         ' prices 10 and 2 that is 1560 + 1560 = 3120, or 1040 each.
         If LSweaponANDarmour.Text = "Aquastone Necklace" Then
-            ADenaPcs = 52 : CrysPcs = 260
+            FirstCrysPcs = 52 : SecondCrysPcs = 260
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -86,16 +86,16 @@ Partial Public Class Form1
         ' These counts are half those of Aquastone Necklace, so at equal prices the per-item cost
         ' is half as well.
         If LSweaponANDarmour.Text = "Aquastone Ring" Then
-            ADenaPcs = 26 : CrysPcs = 130
+            FirstCrysPcs = 26 : SecondCrysPcs = 130
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -107,16 +107,16 @@ Partial Public Class Form1
         ' Chain Boots and Reinforced Mithril Gloves both use 32 and 160; keep the two blocks in
         ' step when changing either.
         If LSweaponANDarmour.Text = "Chain Boots" Then
-            ADenaPcs = 32 : CrysPcs = 160
+            FirstCrysPcs = 32 : SecondCrysPcs = 160
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -128,16 +128,16 @@ Partial Public Class Form1
         ' The selected text must read exactly "Chain Gaters" for this block to run. Changing the
         ' spelling here alone makes the item produce no output.
         If LSweaponANDarmour.Text = "Chain Gaters" Then
-            ADenaPcs = 79 : CrysPcs = 395
+            FirstCrysPcs = 79 : SecondCrysPcs = 395
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -147,16 +147,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Chain Mail Shirt" Then
-            ADenaPcs = 127 : CrysPcs = 635
+            FirstCrysPcs = 127 : SecondCrysPcs = 635
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -169,16 +169,16 @@ Partial Public Class Form1
         ' Flamberge, Orcish Glaive, Silver Axe and Stormbringer. Changing that group's counts means
         ' editing each of those blocks.
         If LSweaponANDarmour.Text = "Chakram" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -190,16 +190,16 @@ Partial Public Class Form1
         ' Quantity 10 gives 3600 and 18000 crystals. At prices of 100 the total is 2,160,000, or
         ' 216,000 each.
         If LSweaponANDarmour.Text = "Composite Armour" Then
-            ADenaPcs = 360 : CrysPcs = 1800
+            FirstCrysPcs = 360 : SecondCrysPcs = 1800
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -210,16 +210,16 @@ Partial Public Class Form1
 
         ' Composite Boots and Mithril Gauntlets both use 62 and 310.
         If LSweaponANDarmour.Text = "Composite Boots" Then
-            ADenaPcs = 62 : CrysPcs = 310
+            FirstCrysPcs = 62 : SecondCrysPcs = 310
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -229,16 +229,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Crystal Staff" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -248,16 +248,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Crystalized Ice Bow" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -267,16 +267,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Cursed Dagger" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -288,16 +288,16 @@ Partial Public Class Form1
         ' 1075 and 5375 are shared by Akat Long Bow, Dark Screamer, Fist Blade, Poleaxe, Sage's
         ' Staff, Sword of Delusion and War Axe. These are the largest counts here.
         If LSweaponANDarmour.Text = "Dark Screamer" Then
-            ADenaPcs = 1075 : CrysPcs = 5375
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -309,16 +309,16 @@ Partial Public Class Form1
         ' The name contains an apostrophe, and the comparison needs the same character. A
         ' typographic apostrophe in the selected text would not match.
         If LSweaponANDarmour.Text = "Demon's Stockings" Then
-            ADenaPcs = 115 : CrysPcs = 575
+            FirstCrysPcs = 115 : SecondCrysPcs = 575
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -328,16 +328,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Demon's Tunic" Then
-            ADenaPcs = 184 : CrysPcs = 920
+            FirstCrysPcs = 184 : SecondCrysPcs = 920
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -347,16 +347,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Earring of Binding" Then
-            ADenaPcs = 74 : CrysPcs = 370
+            FirstCrysPcs = 74 : SecondCrysPcs = 370
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -366,16 +366,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Eldrake" Then
-            ADenaPcs = 34 : CrysPcs = 170
+            FirstCrysPcs = 34 : SecondCrysPcs = 170
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -385,16 +385,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Fist Blade" Then
-            ADenaPcs = 1075 : CrysPcs = 5375
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -404,16 +404,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Flamberge" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -424,16 +424,16 @@ Partial Public Class Form1
 
         ' Karmian Stockings and Tempered Mithril Gaters both use 59 and 295.
         If LSweaponANDarmour.Text = "Karmian Stockings" Then
-            ADenaPcs = 59 : CrysPcs = 295
+            FirstCrysPcs = 59 : SecondCrysPcs = 295
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -444,16 +444,16 @@ Partial Public Class Form1
 
         ' Karmian Tunic and Mithril Shirt both use 95 and 475.
         If LSweaponANDarmour.Text = "Karmian Tunic" Then
-            ADenaPcs = 95 : CrysPcs = 475
+            FirstCrysPcs = 95 : SecondCrysPcs = 475
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -463,16 +463,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Mithril Gauntlets" Then
-            ADenaPcs = 62 : CrysPcs = 310
+            FirstCrysPcs = 62 : SecondCrysPcs = 310
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -482,16 +482,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Mithril Shirt" Then
-            ADenaPcs = 95 : CrysPcs = 475
+            FirstCrysPcs = 95 : SecondCrysPcs = 475
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -501,16 +501,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Moonstone Earring" Then
-            ADenaPcs = 39 : CrysPcs = 195
+            FirstCrysPcs = 39 : SecondCrysPcs = 195
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -520,16 +520,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Necklace of Mermaid" Then
-            ADenaPcs = 99 : CrysPcs = 495
+            FirstCrysPcs = 99 : SecondCrysPcs = 495
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -539,16 +539,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Orcish Glaive" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -558,16 +558,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Poleaxe" Then
-            ADenaPcs = 1075 : CrysPcs = 5375
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -577,16 +577,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Reinforced Mithril Gloves" Then
-            ADenaPcs = 32 : CrysPcs = 160
+            FirstCrysPcs = 32 : SecondCrysPcs = 160
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -596,16 +596,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Ring of Ages" Then
-            ADenaPcs = 49 : CrysPcs = 245
+            FirstCrysPcs = 49 : SecondCrysPcs = 245
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -615,16 +615,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Sage's Staff" Then
-            ADenaPcs = 1075 : CrysPcs = 5375
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -634,16 +634,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Silver Axe" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -653,16 +653,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Stormbringer" Then
-            ADenaPcs = 573 : CrysPcs = 2865
+            FirstCrysPcs = 573 : SecondCrysPcs = 2865
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -672,16 +672,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Sword of Delusion" Then
-            ADenaPcs = 1075 : CrysPcs = 5375
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -691,16 +691,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Tempered Mithril Gaters" Then
-            ADenaPcs = 59 : CrysPcs = 295
+            FirstCrysPcs = 59 : SecondCrysPcs = 295
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -712,16 +712,16 @@ Partial Public Class Form1
         ' Quantity 4 gives 828 and 4140 crystals. At prices 5 and 1 the total is 4140 + 4140 =
         ' 8280, or 2070 each.
         If LSweaponANDarmour.Text = "Theca Leather Armour" Then
-            ADenaPcs = 207 : CrysPcs = 1035
+            FirstCrysPcs = 207 : SecondCrysPcs = 1035
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -731,16 +731,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Theca Leather Gaiters" Then
-            ADenaPcs = 129 : CrysPcs = 645
+            FirstCrysPcs = 129 : SecondCrysPcs = 645
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -750,16 +750,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "Tower Shield" Then
-            ADenaPcs = 65 : CrysPcs = 325
+            FirstCrysPcs = 65 : SecondCrysPcs = 325
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
@@ -769,16 +769,16 @@ Partial Public Class Form1
         End If
 
         If LSweaponANDarmour.Text = "War Axe" Then
-            ADenaPcs = 1075 : CrysPcs = 5375
+            FirstCrysPcs = 1075 : SecondCrysPcs = 5375
             Crys1 = LS1stCrystalCost.Text
             Crys2 = LS2ndCrystalCost.Text
-            CostAdenaCRys = (Quantity * ADenaPcs)
-            Me.TextBox41.Text = CostAdenaCRys
-            CostCrys1 = (CostAdenaCRys * LS1stCrystalCost.Text)
+            CrysCount = (Quantity * FirstCrysPcs)
+            Me.TextBox41.Text = CrysCount
+            CostCrys1 = (CrysCount * LS1stCrystalCost.Text)
             Me.TextBox40.Text = CostCrys1
-            CostAdenaCRys = (Quantity * CrysPcs)
-            Me.TextBox39.Text = CostAdenaCRys
-            CostCrys2 = (CostAdenaCRys * LS2ndCrystalCost.Text)
+            CrysCount = (Quantity * SecondCrysPcs)
+            Me.TextBox39.Text = CrysCount
+            CostCrys2 = (CrysCount * LS2ndCrystalCost.Text)
             Me.TextBox38.Text = CostCrys2
             FinalPrise = ((CostCrys1 + CostCrys2) / Quantity)
             Me.TextBox37.Text = FinalPrise
