@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeCraftHelperAndLuxShopLayout()
         Me.ComboBoxJ.Items.AddRange(New Object() {"Adamentite Nugget", "Animal Bone", "Animal Skin", "Asofe", "Charcoal", "Coal", "Enria", "Iron Ore", "Mithril Ore", "Mold Hardener", "Mold Glue", "Mold Lubricant", "Oriharukon Ore", "Silver Nugget", "Stem", "Stone Of Purity", "Suede", "Thons", "Thread", "Varnish", "", "Braided Hemp", "Coarse Bone Powder", "Cokes", "Compound Braid", "Crafted Leather", "Cord", "Durable Metal Plate", "High Grade Suede", "Leather", "Metal Hardener", "Metalic Fiber", "Metalic Thread", "Oriharukon", "Steel", "Synthetic Cokes", "Varnish Of Purity", "", "Arcsmith's Anvil", "Artisans Frame", "Blacksmith's Frame", "Craftsman Mold", "Leolin's Mold", "Maestro Anvil Lock", "Maestro Holder", "Silver Mold", "Steel Mold", "Warsmith's Holder", "Warsmith's Mold"})
         Me.ComboBoxJ.Location = New System.Drawing.Point(9, 284)
         Me.ComboBoxJ.Name = "ComboBoxJ"

@@ -1049,10 +1049,10 @@ Partial Class Form1
         'ComboBoxJ
         '
         Me.ComboBoxJ.FormattingEnabled = True
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeCraftHelperAndLuxShopLayout()
+        InitializeLuxShopAndBlacksmithLayout()
+        InitializeBlacksmithMerchantAndShotsLayout()
+        InitializeShotsTabsAndFormLayout()
     End Sub
 
 End Class
